@@ -11,9 +11,12 @@ Public Class VxCommTests
 
     <Fact> Public Sub StatusFollowsOpenAndClose()
         OpenPort(0)
-        Assert.Equal(1, VxComm.Get_Com_Status(0))
-        Assert.Equal(8, VxComm.Open_Com(0, IP, Server.CommandPort, 2, 9600, 8, 0, 1))
-        VxComm.Close_Com(0)
+        Try
+            Assert.Equal(1, VxComm.Get_Com_Status(0))
+            Assert.Equal(8, VxComm.Open_Com(0, IP, Server.CommandPort, 2, 9600, 8, 0, 1))
+        Finally
+            VxComm.Close_Com(0)
+        End Try
         Assert.Equal(0, VxComm.Get_Com_Status(0))
         Assert.Equal(8, VxComm.Send_String(0, "lost"))
     End Sub
@@ -55,8 +58,12 @@ Public Class VxCommTests
     <InlineData(2, 9)>
     Public Sub SettingsTheServerRefusesGive90(ByVal serverCom As Byte, ByVal dataBits As Byte)
         ' Port 9 fails the baud command, nine data bits the format command.
-        Assert.Equal(90, VxComm.Open_Com(1, IP, Server.CommandPort, serverCom, 9600, dataBits, 0, 1))
-        Assert.Equal(0, VxComm.Get_Com_Status(1))
+        Try
+            Assert.Equal(90, VxComm.Open_Com(1, IP, Server.CommandPort, serverCom, 9600, dataBits, 0, 1))
+            Assert.Equal(0, VxComm.Get_Com_Status(1))
+        Finally
+            VxComm.Close_Com(1)
+        End Try
     End Sub
 
     <Fact> Public Sub ReadWithNothingArrivingTimesOut()
