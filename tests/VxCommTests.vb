@@ -66,6 +66,32 @@ Public Class VxCommTests
         End Try
     End Sub
 
+    <Fact> Public Sub DataConnectionRefusedLeavesPortClosed()
+        ' A command port that takes both settings, with no data port behind it.
+        Dim gone As DeviceServer = StartOnFreePort()
+        gone.Stop()
+        Dim commands As New TcpListener(IPAddress.Loopback, gone.CommandPort)
+        commands.Start()
+        Dim answer As New Thread(
+            Sub()
+                Using client As Socket = commands.AcceptSocket()
+                    Dim command(63) As Byte
+                    For reply As Integer = 1 To 2
+                        client.Receive(command)
+                        client.Send(Text.Encoding.ASCII.GetBytes("OK"))
+                    Next
+                End Using
+            End Sub)
+        answer.Start()
+        Try
+            Assert.Equal(99, VxComm.Open_Com(2, IP, gone.CommandPort, 2, 9600, 8, 0, 1))
+            Assert.Equal(0, VxComm.Get_Com_Status(2))
+        Finally
+            commands.Stop()
+            VxComm.Close_Com(2)
+        End Try
+    End Sub
+
     <Fact> Public Sub ReadWithNothingArrivingTimesOut()
         OpenPort(0)
         Try

@@ -71,7 +71,7 @@ Public Class VxComm
                     ' The data channel for a port sits at the command port plus the server's port
                     ' number, e.g. 10000 + 2 = 10002.
                     ErrCode = ConnectSocket(Comm_Socket(Com_No), Server_IP, CShort(Command_Port) + Server_COM)
-                    Comm_Connected(Com_No) = True
+                    Comm_Connected(Com_No) = (ErrCode = 0)
                     Open_Com = ErrCode
                 Else
                     Open_Com = Err2
@@ -80,6 +80,7 @@ Public Class VxComm
                 Open_Com = ErrCode
             End If
         Catch ex As Exception
+            If Not Server Is Nothing Then Server.Close()
             Open_Com = 99
         End Try
     End Function
@@ -150,7 +151,7 @@ Public Class VxComm
                 Return 1
             End If
         Else
-            Return 1
+            Return 0
         End If
     End Function
 
@@ -207,7 +208,7 @@ Public Class VxComm
                 ReDim Read_Data(MySocket.Available)
                 ' A single Receive returns only what has arrived by then, so a longer reply can be
                 ' split across several calls.
-                Read_len = MySocket.Receive(Read_Data, MySocket.Available, SocketFlags.None)
+                Read_len = MySocket.Receive(Read_Data, Read_Data.Length - 1, SocketFlags.None)
                 Return 0
             End If
         Else
@@ -228,7 +229,7 @@ Public Class VxComm
                 Return 15
             Else
                 ReDim Read_Data(MySocket.Available)
-                Read_len = MySocket.Receive(Read_Data, MySocket.Available, SocketFlags.None)
+                Read_len = MySocket.Receive(Read_Data, Read_Data.Length - 1, SocketFlags.None)
                 Return 0
             End If
         Else
