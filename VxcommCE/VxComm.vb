@@ -239,8 +239,7 @@ Public Class VxComm
     Private Shared Function Sock_Send_String(ByRef MySocket As Socket, ByRef Send_ASC As String) As Byte
         If MySocket.Connected = True Then
             Dim Send_Data() As Byte
-            Dim sMsg As String = Send_ASC
-            Send_Data = Encoding.ASCII.GetBytes(sMsg)
+            Send_Data = Encoding.ASCII.GetBytes(Send_ASC)
             MySocket.Send(Send_Data, Send_Data.Length, SocketFlags.DontRoute)
             Return 0
         Else
@@ -251,15 +250,12 @@ Public Class VxComm
         If MySocket.Connected = True Then
             Dim Receive_Data() As Byte
             Dim Receive_len As Integer
-            Dim asc_byte As Text.Encoding
             Dim tStart As Long
             Dim tEnd As Long
 
-            asc_byte = Encoding.ASCII
             ' The buffer is sized from Max_len at call time, as Max_len + 1 bytes, and one reply
             ' is cut at that size.
             ReDim Receive_Data(Max_len)
-            Dim s1 As String = Nothing
             tStart = WinCon.Wcon.System.GetTimeTicks
             Do
                 If MySocket.Available <> 0 Then Exit Do
@@ -271,7 +267,7 @@ Public Class VxComm
                 ' One Receive call is made, so the string holds whatever has arrived by then and
                 ' may be part of a longer message.
                 Receive_len = MySocket.Receive(Receive_Data, Receive_Data.Length, SocketFlags.None)
-                READ_ASC = s1 + asc_byte.GetString(Receive_Data, 0, Receive_len)
+                READ_ASC = Encoding.ASCII.GetString(Receive_Data, 0, Receive_len)
                 Return 0
             End If
         Else
@@ -280,18 +276,14 @@ Public Class VxComm
     End Function
     Private Shared Function Sock_Send_Read_String(ByRef MySocket As Socket, ByRef Send_S As String, ByRef Read_S As String) As Byte
         If MySocket.Connected = True Then
-            Dim asc_byte As Text.Encoding
-            asc_byte = Encoding.ASCII
-
             Dim Send_Byte() As Byte, Receive_Byte() As Byte
             Dim Read_Len As Integer
 
             Dim tStart As Long
             Dim tEnd As Long
 
-            Send_Byte = asc_byte.GetBytes(Send_S)
+            Send_Byte = Encoding.ASCII.GetBytes(Send_S)
             ReDim Receive_Byte(Max_len)
-            Dim s1 As String = Nothing
             MySocket.Send(Send_Byte, Send_Byte.Length, SocketFlags.DontRoute)
 
             tStart = WinCon.Wcon.System.GetTimeTicks
@@ -303,7 +295,7 @@ Public Class VxComm
                 Return 15
             Else
                 Read_Len = MySocket.Receive(Receive_Byte, Receive_Byte.Length, SocketFlags.None)
-                Read_S = s1 + asc_byte.GetString(Receive_Byte, 0, Read_Len)
+                Read_S = Encoding.ASCII.GetString(Receive_Byte, 0, Read_Len)
                 Return 0
             End If
         Else
