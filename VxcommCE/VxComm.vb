@@ -146,12 +146,12 @@ Public Class VxComm
     Public Shared Function DataInCom(ByVal Com_NO As Byte) As Boolean
         If Comm_Connected(Com_NO) = True Then
             If Comm_Socket(Com_NO).Available = 0 Then
-                Return 0
+                Return False
             Else
-                Return 1
+                Return True
             End If
         Else
-            Return 0
+            Return False
         End If
     End Function
 
